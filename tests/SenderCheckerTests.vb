@@ -55,6 +55,7 @@ Public Class SenderCheckerTests
       Finally
         WebRequest.DefaultWebProxy = proxy
         station.Kill()
+        File.Delete(stations)
       End Try
     End Using
   End Sub
