@@ -5,7 +5,8 @@ Public Class SenderChecker
     ' the result as it was.
     Label1.Text = LinkCheck.playState
     If Label1.Text = "3" Then
-      Button2.Enabled = True
+      ' Only the link that was tested may be added.
+      Button2.Enabled = (LinkBox.Text = LinkCheck.URL)
       Label6.Text = "Alles in ordnung"
       Label6.ForeColor = Color.Green
     End If
@@ -21,6 +22,7 @@ Public Class SenderChecker
 
   Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
     LinkCheck.URL = LinkBox.Text
+    Button2.Enabled = False
     TimerCheck.Enabled = True
   End Sub
 
@@ -35,18 +37,20 @@ Public Class SenderChecker
     ' InputBox also returns "" on Cancel.
     If SenderName = "" Then
       MessageBox.Show("Du musst schon einen namen für den Sender angeben!", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
-      For i = 0 To 10
-        Form1.ListBox1.Items.Add("Name " & i.ToString)
-      Next
       For Each str As String In Form1.ListBox1.Items
         If str.Contains(SenderName) Then
         End If
       Next
     Else
       Dim link As String = Me.LinkBox.Text
-      MsgBox("Der Sender wurde Erfolgreich hinzugefügt")
       ' Escaping keeps "&" or spaces in name or link from splitting the query.
-      Form1.SendLink("http://203.0.113.10/add.php?name=" & Uri.EscapeDataString(SenderName) & "&url=" & Uri.EscapeDataString(link) & "&code=" & Form1.GetHwID)
+      Try
+        Form1.SendLink("http://203.0.113.10/add.php?name=" & Uri.EscapeDataString(SenderName) & "&url=" & Uri.EscapeDataString(link) & "&code=" & Form1.GetHwID)
+      Catch ex As System.Net.WebException
+        MessageBox.Show("Der Sender konnte nicht hinzugefügt werden: " & ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Return
+      End Try
+      MsgBox("Der Sender wurde Erfolgreich hinzugefügt")
       Me.Close()
     End If
   End Sub

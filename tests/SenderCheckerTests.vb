@@ -49,7 +49,11 @@ Public Class SenderCheckerTests
         TestLink(checker, Radio & "radio.mp3")
         Assert.Equal(2, Answer(checker, ""))
         Assert.Single(File.ReadAllLines(stations))
-        Assert.Equal(Enumerable.Range(0, 11).Select(Function(i) "Name " & i), MainForm.ListBox1.Items.Cast(Of String)())
+        Assert.Empty(MainForm.ListBox1.Items)
+        ' With the station server out of reach the name prompt and an error are shown, and the checker stays open.
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & FreePort(), True)
+        Assert.Equal(2, Answer(checker, "Radio Eins & Co"))
+        Assert.False(checker.IsDisposed)
         checker.Close()
         MainForm.Close()
       Finally
