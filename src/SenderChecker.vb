@@ -26,7 +26,7 @@ Public Class SenderChecker
     TimerCheck.Enabled = True
   End Sub
 
-  Private Sub SenderName_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub SenderChecker_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     ' Adding stays locked until a test reaches Playing; volume 0 keeps the test silent.
     Button2.Enabled = False
     LinkCheck.settings.volume = 0
