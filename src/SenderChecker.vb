@@ -42,10 +42,9 @@ Public Class SenderChecker
         End If
       Next
     Else
-      Dim link As String = Me.LinkBox.Text
       ' Escaping keeps "&" or spaces in name or link from splitting the query.
       Try
-        Form1.SendLink("http://203.0.113.10/add.php?name=" & Uri.EscapeDataString(SenderName) & "&url=" & Uri.EscapeDataString(link) & "&code=" & Form1.GetHwID)
+        Form1.SendLink("http://203.0.113.10/add.php?name=" & Uri.EscapeDataString(SenderName) & "&url=" & Uri.EscapeDataString(LinkBox.Text) & "&code=" & Form1.GetHwID)
       Catch ex As System.Net.WebException
         MessageBox.Show("Der Sender konnte nicht hinzugefügt werden: " & ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Return
