@@ -11,7 +11,7 @@ Public Class Form1
   End Sub
 
   Public Function GetHwID() As String
-    ' The first physical address in the order of the adapters' names stays the same from start to start.
+    ' The first physical address in the order of the adapters' ids stays the same from start to start.
     For Each adapter In System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces().OrderBy(Function(a) a.Id)
       Dim address As String = adapter.GetPhysicalAddress().ToString()
       If address.Trim("0"c) <> "" Then Return address
